@@ -5,4 +5,8 @@ Imports KadGen.WinFormSupport
 ''' </summary>
 Public Class Form1
 
+    Private Sub exitMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles exitMenuItem.Click
+        Me.Close()
+    End Sub
+
 End Class

@@ -30,4 +30,12 @@ Public Class FileMenuTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ExitClosesTheForm()
+        Using form As New Form1()
+            FileMenu(form).DropDownItems("exitMenuItem").PerformClick()
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
+
 End Class
