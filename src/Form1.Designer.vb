@@ -68,7 +68,7 @@ Partial Class Form1
         Me.openMenuItem.IsStandardItem = False
         Me.openMenuItem.Name = "openMenuItem"
         Me.openMenuItem.Size = New System.Drawing.Size(167, 22)
-        Me.openMenuItem.Text = "&Save"
+        Me.openMenuItem.Text = "&Open"
         '
         'saveMenuItem
         '
@@ -76,7 +76,7 @@ Partial Class Form1
         Me.saveMenuItem.IsStandardItem = True
         Me.saveMenuItem.Name = "saveMenuItem"
         Me.saveMenuItem.Size = New System.Drawing.Size(167, 22)
-        Me.saveMenuItem.Text = "&Open"
+        Me.saveMenuItem.Text = "&Save"
         '
         'ToolStripSeparator1
         '

@@ -14,6 +14,8 @@ Public Class FileMenuTests
             Dim file = FileMenu(form)
             file.ShowDropDown()
             Assert.True(file.DropDownItems("saveMenuItem").Available)
+            Assert.Equal("&Save", file.DropDownItems("saveMenuItem").Text)
+            Assert.Equal("&Open", file.DropDownItems("openMenuItem").Text)
             For Each name In {"newMenuItem", "openMenuItem", "nonStandardMenuItem1", "nonStandardMenuItem2", "nonStandardMenuItem3", "exitMenuItem"}
                 Assert.False(file.DropDownItems(name).Available, name)
             Next
