@@ -23,7 +23,7 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.SpecialMenuItem1 = New KadGen.WinFormSupport.SpecialMenuItem()
+        Me.fileMenuItem = New KadGen.WinFormSupport.SpecialMenuItem()
         Me.newMenuItem = New KadGen.WinFormSupport.SpecialMenuItem()
         Me.openMenuItem = New KadGen.WinFormSupport.SpecialMenuItem()
         Me.saveMenuItem = New KadGen.WinFormSupport.SpecialMenuItem()
@@ -38,21 +38,21 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SpecialMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.fileMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(284, 24)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'SpecialMenuItem1
+        'fileMenuItem
         '
-        Me.SpecialMenuItem1.AlwaysHidden = False
-        Me.SpecialMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.newMenuItem, Me.openMenuItem, Me.saveMenuItem, Me.ToolStripSeparator1, Me.nonStandardMenuItem1, Me.nonStandardMenuItem2, Me.nonStandardMenuItem3, Me.ToolStripSeparator2, Me.exitMenuItem})
-        Me.SpecialMenuItem1.IsStandardItem = False
-        Me.SpecialMenuItem1.Name = "SpecialMenuItem1"
-        Me.SpecialMenuItem1.Size = New System.Drawing.Size(37, 20)
-        Me.SpecialMenuItem1.Text = "File"
+        Me.fileMenuItem.AlwaysHidden = False
+        Me.fileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.newMenuItem, Me.openMenuItem, Me.saveMenuItem, Me.ToolStripSeparator1, Me.nonStandardMenuItem1, Me.nonStandardMenuItem2, Me.nonStandardMenuItem3, Me.ToolStripSeparator2, Me.exitMenuItem})
+        Me.fileMenuItem.IsStandardItem = False
+        Me.fileMenuItem.Name = "fileMenuItem"
+        Me.fileMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.fileMenuItem.Text = "File"
         '
         'newMenuItem
         '
@@ -136,7 +136,7 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents SpecialMenuItem1 As KadGen.WinFormSupport.SpecialMenuItem
+    Friend WithEvents fileMenuItem As KadGen.WinFormSupport.SpecialMenuItem
     Friend WithEvents newMenuItem As KadGen.WinFormSupport.SpecialMenuItem
     Friend WithEvents openMenuItem As KadGen.WinFormSupport.SpecialMenuItem
     Friend WithEvents saveMenuItem As KadGen.WinFormSupport.SpecialMenuItem
